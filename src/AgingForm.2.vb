@@ -9,7 +9,7 @@ Imports System.Media.SoundPlayer
 Partial Public Class AgingForm
     Inherits Form
 
-    Private Sub AgingForm_Load(sender As Object, e As EventArgs)
+    Private Sub AgingForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim serialPorts() As String
         Dim nCnt As Int32
@@ -334,7 +334,7 @@ Partial Public Class AgingForm
 
             ' Month and day are not zero-padded, so month 3, day 5 end in "-3-5". This string is
             ' written to both the CSV and test_date.
-            AG_DATE(chNum) = Year(Now) & "-" & Month(Now) & "-" & Day(Now)
+            AG_DATE(chNum) = Year(Now) & "-" & Month(Now) & "-" & DateAndTime.Day(Now)
             saveMessage = "DATE," & AG_DATE(chNum)
             ' The DATE line goes through Save_CSV_Dir. The remaining header lines go through
             ' Save_CSV, so this call comes first.
@@ -726,5 +726,80 @@ Partial Public Class AgingForm
         Return False
 
     End Function
+
+    ''' <summary>
+    ''' The settings file, name=value lines beside the program.
+    ''' </summary>
+    Private ReadOnly IniFilePath As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AgingForm.ini")
+    Private Sub Read_ini()
+
+        Dim value As String
+
+        ' With no file the values the view starts with stay.
+        If Not IO.File.Exists(IniFilePath) Then Exit Sub
+
+        For Each line As String In IO.File.ReadAllLines(IniFilePath)
+            value = Mid(line, InStr(line, "=") + 1)
+            Select Case Split(line, "=")(0)
+                Case "txb_limit" : txb_limit.Text = value
+                Case "txb_minimum" : txb_minimum.Text = value
+                Case "txb_maximum" : txb_maximum.Text = value
+                Case "txbDevTemp" : txbDevTemp.Text = value
+                Case "txbCartTemp" : txbCartTemp.Text = value
+                Case "nudErrRange" : nudErrRange.Value = Val(value)
+                Case "PowerOnTime" : PowerOnTime = Val(value)
+                Case "PowerOnTimeout" : PowerOnTimeout = Val(value)
+                Case "ConnTimeout" : ConnTimeout = Val(value)
+                Case "nudJigNum" : nudJigNum.Value = Val(value)
+            End Select
+        Next
+
+    End Sub
+    Private Sub Save_ini()
+
+        ' nudJigNum is written last: setting it in Read_ini saves the settings read before it.
+        IO.File.WriteAllLines(IniFilePath, {
+            "txb_limit=" & txb_limit.Text,
+            "txb_minimum=" & txb_minimum.Text,
+            "txb_maximum=" & txb_maximum.Text,
+            "txbDevTemp=" & txbDevTemp.Text,
+            "txbCartTemp=" & txbCartTemp.Text,
+            "nudErrRange=" & nudErrRange.Value,
+            "PowerOnTime=" & PowerOnTime,
+            "PowerOnTimeout=" & PowerOnTimeout,
+            "ConnTimeout=" & ConnTimeout,
+            "nudJigNum=" & nudJigNum.Value})
+
+    End Sub
+    ''' <summary>
+    ''' Starts a new CSV file for a channel's run, in a folder of the day beside the program, and
+    ''' writes saveMessage as its first line.
+    ''' </summary>
+    Private Sub Save_CSV_Dir(ByVal chNum As Int32, ByVal saveMessage As String)
+
+        Dim dirPath As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AgingData", Format(Now, "yyyy-MM-dd"))
+
+        IO.Directory.CreateDirectory(dirPath)
+        FileSavePath(chNum) = IO.Path.Combine(dirPath, "CH" & chNum & "_" & Format(Now, "HHmmss") & ".csv")
+        IO.File.WriteAllText(FileSavePath(chNum), saveMessage & vbCrLf)
+
+    End Sub
+    Private Sub Save_CSV(ByVal chNum As Int32, ByVal saveMessage As String)
+
+        IO.File.AppendAllText(FileSavePath(chNum), saveMessage & vbCrLf)
+
+    End Sub
+    Private Sub CheckDevConnection(ByVal chNum As Int32)
+
+        If DevConnectFlag(chNum) = True Then
+            txbInfoBox(chNum).Text = "연결"
+            txbInfoBox(chNum).BackColor = Color.Green
+        Else
+            txbInfoBox(chNum).Text = "미연결"
+            txbInfoBox(chNum).BackColor = Color.Red
+        End If
+        txbInfoBox(chNum).Refresh()
+
+    End Sub
 
 End Class
