@@ -802,4 +802,58 @@ Partial Public Class AgingForm
 
     End Sub
 
+    Private Sub btnRun_Click(sender As Object, e As EventArgs) Handles btnRun1.Click, btnRun2.Click, btnRun3.Click, btnRun4.Click, btnRun5.Click, btnRun6.Click, btnRun7.Click, btnRun8.Click, btnRun9.Click, btnRun10.Click
+
+        cmdRunButton(Array.IndexOf(btnRun, sender))
+
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+        exit_Process()
+
+    End Sub
+    Private Sub btn_limit_Click(sender As Object, e As EventArgs) Handles btn_limit.Click
+
+        gb_limit.Visible = True
+
+    End Sub
+    Private Sub btn_shot_Click(sender As Object, e As EventArgs) Handles btn_shot.Click
+
+        gb_shot_range.Visible = True
+
+    End Sub
+    Private Sub btn_limit_save_Click(sender As Object, e As EventArgs) Handles btn_limit_save.Click
+
+        Save_ini()
+        gb_limit.Visible = False
+
+    End Sub
+    Private Sub btn_shot_ok_Click(sender As Object, e As EventArgs) Handles btn_shot_ok.Click
+
+        Save_ini()
+        gb_shot_range.Visible = False
+
+    End Sub
+    Private Sub nudJigNum_ValueChanged(sender As Object, e As EventArgs) Handles nudJigNum.ValueChanged
+
+        Save_ini()
+
+    End Sub
+    ''' <summary>
+    ''' Clears the "Click" placeholder so a serial number can be typed or scanned in.
+    ''' </summary>
+    Private Sub txbSN_Click(sender As Object, e As EventArgs) Handles txbMainSN1.Click, txbMainSN2.Click, txbMainSN3.Click, txbMainSN4.Click, txbMainSN5.Click, txbMainSN6.Click, txbMainSN7.Click, txbMainSN8.Click, txbMainSN9.Click, txbMainSN10.Click,
+        txbCartSN1.Click, txbCartSN2.Click, txbCartSN3.Click, txbCartSN4.Click, txbCartSN5.Click, txbCartSN6.Click, txbCartSN7.Click, txbCartSN8.Click, txbCartSN9.Click, txbCartSN10.Click
+
+        If sender.Text = "Click" Then
+            sender.Text = ""
+        End If
+
+    End Sub
+    Private Sub txbLimit_Click(sender As Object, e As EventArgs) Handles txbDevTemp.Click, txbCartTemp.Click, txb_minimum.Click, txb_maximum.Click
+
+        sender.SelectAll()
+
+    End Sub
+
 End Class
