@@ -450,7 +450,7 @@ cmd_end:
             tmp_no = Mid(rxMessage, 1, 1)
             tmp_val = Mid(rxMessage, InStr(rxMessage, "]"), 1)
 
-            tmp_str = Mid(rxMessage, 2, 10)
+            tmp_str = Mid(rxMessage, 2, Len(tmpCmdMessage))
 
             If tmp_str = tmpCmdMessage And tmp_no = "[" And tmp_val = "]" Then
                 tmp_str = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
@@ -481,7 +481,7 @@ cmd_end:
             tmp_no = Mid(rxMessage, 1, 1)
             tmp_val = Mid(rxMessage, InStr(rxMessage, "]"), 1)
 
-            tmp_str = Mid(rxMessage, 2, 10)
+            tmp_str = Mid(rxMessage, 2, Len(tmpCmdMessage))
 
             If tmp_str = tmpCmdMessage And tmp_no = "[" And tmp_val = "]" Then
                 tmp_str = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
