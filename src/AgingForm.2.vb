@@ -856,4 +856,93 @@ Partial Public Class AgingForm
 
     End Sub
 
+    ''' <summary>
+    ''' Handles every complete line the jig has sent: [agdata CH,SHOT,EXT,AMP,CT] for a channel's
+    ''' run and [agtpmode CH,1] for a device powered on. Then starts auto power-on for idle channels
+    ''' that ask for it. rxMessage keeps a line not yet complete for the next tick.
+    ''' </summary>
+    Private Sub cmdTimer_Tick(sender As Object, e As EventArgs) Handles cmdTimer.Tick
+
+        Dim nCnt As Int32
+        Dim line As String
+        Dim rxData() As String
+
+        If Not SerialPort1.IsOpen Then Exit Sub
+
+        ' A stop inside may show a message box, whose message loop must not run this again.
+        cmdTimer.Enabled = False
+        Try
+            ' Mono's ReadExisting waits for data when none is waiting.
+            If SerialPort1.BytesToRead > 0 Then rxMessage &= SerialPort1.ReadExisting()
+            Do While InStr(rxMessage, vbLf) > 0
+                line = Replace(Mid(rxMessage, 1, InStr(rxMessage, vbLf) - 1), vbCr, "")
+                rxMessage = Mid(rxMessage, InStr(rxMessage, vbLf) + 1)
+                ' A line cut short by SendData's DiscardInBuffer is dropped up to the next "[".
+                line = Mid(line, Math.Max(InStrRev(line, "["), 1))
+                If line.StartsWith("[agdata ") And line.EndsWith("]") Then
+                    rxData = Split(Mid(line, 9, Len(line) - 9), ",")
+                    nCnt = Val(rxData(0))
+                    If UBound(rxData) = 4 And nCnt >= 1 And nCnt <= CNT_CH Then
+                        DevConnectFlag(nCnt) = True
+                        If EnableRunTime(nCnt) = True Then
+                            txbShotCnt(nCnt).Text = rxData(1)
+                            ' AMP is the main body's temperature, CT the cartridge's.
+                            If txtMainStartTemp(nCnt).Text = "" Then
+                                txtMainStartTemp(nCnt).Text = rxData(3)
+                                txtCartStartTemp(nCnt).Text = rxData(4)
+                            End If
+                            txtMainEndTemp(nCnt).Text = rxData(3)
+                            txtCartEndTemp(nCnt).Text = rxData(4)
+                            If nCnt <= 5 Then
+                                txtExtTemp1.Text = rxData(2)
+                            Else
+                                txtExtTemp2.Text = rxData(2)
+                            End If
+                            txbCmdWindow(nCnt).AppendText(line & vbCrLf)
+                            Save_CSV(nCnt, Format(Now, "HH:mm:ss") & "," & Join(rxData, ","))
+
+                            ' A temperature above its limit on more than nudErrRange lines in a
+                            ' row stops the run, as does a shot count reaching the shot limit.
+                            dev_data = Val(rxData(3))
+                            cart_data = Val(rxData(4))
+                            dev_limit = Val(txbDevTemp.Text)
+                            cart_limit = Val(txbCartTemp.Text)
+                            If dev_data > dev_limit Or cart_data > cart_limit Then
+                                error_check(nCnt) += 1
+                            Else
+                                error_check(nCnt) = 0
+                            End If
+                            If error_check(nCnt) > nudErrRange.Value Then
+                                error_check(nCnt) = 0
+                                AG_ERROR(nCnt) = "TEMP OVER"
+                                cmdRunButton(nCnt)
+                            ElseIf Val(txb_limit.Text) > 0 And Val(rxData(1)) >= Val(txb_limit.Text) Then
+                                cmdRunButton(nCnt)
+                            End If
+                        End If
+                    End If
+                ElseIf line.StartsWith("[agtpmode ") And line.EndsWith(",1]") Then
+                    nCnt = Val(Mid(line, 11))
+                    If nCnt >= 1 And nCnt <= CNT_CH Then
+                        RunPowerOnFlag(nCnt) = False
+                        DevConnectFlag(nCnt) = True
+                        CheckDevConnection(nCnt)
+                    End If
+                End If
+            Loop
+
+            For nCnt = 1 To CNT_CH
+                If btnRun(nCnt).Text = "시작" And chbAutoPowerOn(nCnt).Checked And AutoPowerOnFlag(nCnt) = False And DevConnectFlag(nCnt) = False Then
+                    AutoPowerOnFlag(nCnt) = True
+                    cmdAutoPowerOn(nCnt)
+                End If
+            Next
+        Catch ex As Exception
+            MsgBox(Err.Description)
+        Finally
+            cmdTimer.Enabled = True
+        End Try
+
+    End Sub
+
 End Class
