@@ -15,7 +15,8 @@ if ! $PG/pg_isready -q -h 127.0.0.1; then
   fi
   su postgres -c "$PG/pg_ctl -D $DATA -l $DATA/log -w -o '-c listen_addresses=127.0.0.1 -c unix_socket_directories=/tmp' start" >/dev/null
 fi
-psql -q -h /tmp -U postgres -c "DO \$\$ BEGIN IF NOT EXISTS (SELECT FROM pg_roles WHERE rolname = 'mes_user') THEN CREATE ROLE mes_user LOGIN PASSWORD '<password>'; END IF; END \$\$;"
+psql -h /tmp -U postgres -tAc "SELECT 1 FROM pg_roles WHERE rolname = 'mes_user'" | grep -q 1 ||
+  psql -q -h /tmp -U postgres -c "CREATE ROLE mes_user LOGIN PASSWORD '<password>'"
 psql -h /tmp -U postgres -tAc "SELECT 1 FROM pg_database WHERE datname = 'mes-data'" | grep -q 1 ||
   psql -q -h /tmp -U postgres -c 'CREATE DATABASE "mes-data" OWNER mes_user'
 PGOPTIONS='-c client_min_messages=warning' PGPASSWORD='<password>' psql -q -h mes-db.example -U mes_user -d mes-data -f src/temperature_chambers.sql
