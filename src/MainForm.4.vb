@@ -458,6 +458,8 @@ cmd_end:
                 ' The device confirms a stored value by answering "success" where a read would
                 ' return the value.
                 If tmp_str <> "success" Then GoTo cmd_error
+            Else
+                GoTo cmd_error
             End If
 
 
@@ -487,6 +489,8 @@ cmd_end:
                 tmp_str = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
 
                 If tmp_str <> "success" Then GoTo cmd_error
+            Else
+                GoTo cmd_error
             End If
 
             txbCartBox.Text = "SUCCESS"

@@ -12,7 +12,7 @@ Partial Public Class MainForm
             MsgBox("정보가 부족합니다. 빈칸을 채워주세요.")
         Else
             ' Val turns non-numeric text into 0. This check runs on the text as typed. Disabled
-            ' fields are overwritten with fixed values only after it.
+            ' fields are overwritten with fixed values after it and checked once more.
             If Val(txbShot.Text) > Val(txbMaxShot.Text) Then
                 MsgBox("입력 정보 형식을 확인해주세요.")
             Else
@@ -41,6 +41,7 @@ Partial Public Class MainForm
                     ' shows "Timeout 0".
                     GoTo FailProcess
                 End If
+                If Val(txbShot.Text) > Val(txbMaxShot.Text) Then GoTo FailProcess
                 Try
                     Dim msgHead As String
                     Dim msgTail As String
@@ -69,6 +70,8 @@ Partial Public Class MainForm
                         If AckMsg <> "success" Then
                             GoTo FailProcess
                         End If
+                    Else
+                        GoTo FailProcess
                     End If
                     tmpCmdMessage = "tshotcnt"
                     cmdMessage = "[sb" & tmpCmdMessage & " " & txbMaxShot.Text & "]"
@@ -87,6 +90,8 @@ Partial Public Class MainForm
                         If AckMsg <> "success" Then
                             GoTo FailProcess
                         End If
+                    Else
+                        GoTo FailProcess
                     End If
                     txbShotBox.Text = "SUCCESS"
                     txbShotBox.BackColor = Color.Green
@@ -173,8 +178,7 @@ AllRight:
                     txbFactory.Text = AckMsg
                 End If
             Else
-                ' Here a reply whose header does not match counts as a failure. The write handlers
-                ' do not jump on a header mismatch.
+                ' A reply whose header does not match counts as a failure.
                 GoTo FailProcess
             End If
 
@@ -196,12 +200,13 @@ AllRight:
                     GoTo FailProcess
                 Else
                     ' Only the first two characters of the model code are used. Any value other
-                    ' than "11" or "21" leaves both device buttons unchecked.
+                    ' than the codes Button4_Click writes (11, 12, 21, 22) leaves both device
+                    ' buttons unchecked.
                     Source = Mid(AckMsg, 1, 2)
-                    If Source = "11" Then
+                    If Source = "11" Or Source = "12" Then
                         rdbDevPro.Checked = True
                         rdbDevLux.Checked = False
-                    ElseIf Source = "21" Then
+                    ElseIf Source = "21" Or Source = "22" Then
                         rdbDevPro.Checked = False
                         rdbDevLux.Checked = True
                     Else
@@ -229,6 +234,8 @@ AllRight:
                 If AckMsg = "fail" Then
                     GoTo FailProcess
                 End If
+            Else
+                GoTo FailProcess
             End If
             ' These codes match the CartType values sent when writing: 1 for CT015 and 2 for
             ' CT030.
@@ -357,6 +364,8 @@ AllRight:
                     If AckMsg <> "success" Then
                         GoTo FailProcess
                     End If
+                Else
+                    GoTo FailProcess
                 End If
                 tmpCmdMessage = "ctmodel"
                 cmdMessage = "[sb" & tmpCmdMessage & " " & setModel & "]"
@@ -375,6 +384,8 @@ AllRight:
                     If AckMsg <> "success" Then
                         GoTo FailProcess
                     End If
+                Else
+                    GoTo FailProcess
                 End If
                 tmpCmdMessage = "carttype"
                 cmdMessage = "[sb" & tmpCmdMessage & " " & CartType & "]"
@@ -393,6 +404,8 @@ AllRight:
                     If AckMsg <> "success" Then
                         GoTo FailProcess
                     End If
+                Else
+                    GoTo FailProcess
                 End If
                 Dim i As Integer
                 Dim tmpstr As Integer
@@ -434,6 +447,8 @@ AllRight:
                     If AckMsg <> "success" Then
                         GoTo FailProcess
                     End If
+                Else
+                    GoTo FailProcess
                 End If
                 txbInfoBox.Text = "SUCCESS"
                 txbInfoBox.BackColor = Color.Green

@@ -135,6 +135,8 @@ LABEL02:
                 Else
                     GoTo LABEL01
                 End If
+            Else
+                GoTo LABEL01
             End If
 
             tmpCmdMessage = "rearsen"
@@ -157,6 +159,8 @@ LABEL02:
                 Else
                     GoTo LABEL01
                 End If
+            Else
+                GoTo LABEL01
             End If
 
             txbSensorBox.Text = "SUCCESS"
@@ -303,6 +307,8 @@ LABEL02:
                 Else
                     GoTo LABEL01
                 End If
+            Else
+                GoTo LABEL01
             End If
 
             tmpCmdMessage = "ctagency"
@@ -325,6 +331,8 @@ LABEL02:
                 Else
                     GoTo LABEL01
                 End If
+            Else
+                GoTo LABEL01
             End If
 
             txbLocalBox.Text = "SUCCESS"
@@ -379,6 +387,8 @@ LABEL02:
                 Else
                     GoTo LABEL01
                 End If
+            Else
+                GoTo LABEL01
             End If
 
             txbAuthBox.Text = "SUCCESS"
@@ -605,6 +615,8 @@ LABEL02:
                 Else
                     GoTo LABEL01
                 End If
+            Else
+                GoTo LABEL01
             End If
 
             txbAuthBoxDev.Text = "SUCCESS"

@@ -175,7 +175,7 @@ Partial Public Class MainForm
                 End If
                 tmpCmdMessage = "wrstconf"
                 ' Example frame: "[sbwrstconf jomt,2403000123,10,X,Y]".
-                cmdMessage = "[sb" + tmpCmdMessage + " " + "jomt" + "," + rSendYear + "," + rModel + "," + txbAbroadDev.Text + "," + txbAgencyDev.Text + "]"
+                cmdMessage = "[sb" + tmpCmdMessage + " " + txbFactoryDev.Text + "," + rSendYear + "," + rModel + "," + txbAbroadDev.Text + "," + txbAgencyDev.Text + "]"
                 retErr = SendData(cmdMessage)
                 i = 0
                 If retErr Then

@@ -64,6 +64,14 @@ Public Class MainFormTests
             form.btnWrShot.PerformClick()
             form.btnRdShot.PerformClick()
             Assert.Equal("6100", form.txbShot.Text)
+            ' A shot count above the pair's fixed maximum is not sent, whatever the locked box held.
+            Raise(form.LblRemainShot, "DoubleClick")
+            form.txbShot.Text = "7000"
+            form.txbMaxShot.Text = "9000"
+            form.btnWrShot.PerformClick()
+            Assert.Equal("Timeout 0", form.txbShotBox.Text)
+            form.btnRdShot.PerformClick()
+            Assert.Equal("6100", form.txbShot.Text)
         End Using
     End Sub
 
@@ -71,7 +79,7 @@ Public Class MainFormTests
     Public Sub CartridgeInfoWrittenThenRead()
         Using form = Opened(New MainForm(), DevicePort)
             form.rdbDevLux.Checked = True
-            form.rdbCT030.Checked = True
+            form.rdbCT015.Checked = True
             form.nudYear.Text = "25"
             form.nudMonth.Text = "7"
             form.nudSN.Text = "345"
@@ -80,8 +88,8 @@ Public Class MainFormTests
             form.Button3.PerformClick()
             Assert.Equal("SUCCESS", form.txbInfoBox.Text)
             Assert.Equal("TELRANOR", form.txbFactory.Text)
-            Assert.True(form.rdbDevLux.Checked And form.rdbCT030.Checked)
-            Assert.Equal("21" & "2507" & "345000", form.txbBarcode.Text)
+            Assert.True(form.rdbDevLux.Checked And form.rdbCT015.Checked)
+            Assert.Equal("22" & "2507" & "345000", form.txbBarcode.Text)
         End Using
     End Sub
 
@@ -130,6 +138,8 @@ Public Class MainFormTests
     <Fact>
     Public Sub StationConfigWrittenThenRead()
         Using form = Opened(New MainForm(), DevicePort)
+            Ask(form.SerialPort1, "[sbwrstconf F7,2612000001,10,82,0]")
+            form.Button9.PerformClick()
             form.rdbDevLuxDev.Checked = True
             form.nudYearDev.Text = "24"
             form.nudMonthDev.Text = "3"
@@ -140,7 +150,7 @@ Public Class MainFormTests
             Assert.Equal("SUCCESS", form.txbInfoBoxDev.Text)
             form.Button9.PerformClick()
             Assert.Equal("SUCCESS", form.txbInfoBoxDev.Text)
-            Assert.Equal("jomt", form.txbFactoryDev.Text)
+            Assert.Equal("F7", form.txbFactoryDev.Text)
             Assert.True(form.rdbDevLuxDev.Checked)
             Assert.Equal("X", form.txbAbroadDev.Text)
             Assert.Equal("Y", form.txbAgencyDev.Text)
@@ -220,6 +230,37 @@ Public Class MainFormTests
             form.btnWrCart.PerformClick()
             device.Join()
             Assert.Equal("Timeout 1", form.txbCartBox.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WritesAndAuthenticationsAnsweredWithoutTheCommandsEchoFail()
+        Using peer As New SerialPort(QuietPeer, 230400), form = Opened(New MainForm(), QuietPort)
+            peer.Open()
+            peer.DiscardInBuffer()
+            ' The test answers as a device that takes every command but answers one without its name.
+            Dim unechoed As String = ""
+            Dim device As New Threading.Thread(Sub()
+                                                   Try
+                                                       Do
+                                                           Dim name As String = Split(Mid(peer.ReadLine(), 4), " ")(0)
+                                                           peer.WriteLine(If(name = unechoed, "[done success]", "[" & name & " success]"))
+                                                       Loop
+                                                   Catch ex As Exception
+                                                   End Try
+                                               End Sub) With {.IsBackground = True}
+            device.Start()
+            form.txbFront.Text = "1"
+            form.txbRear.Text = "2"
+            form.txbAbroad.Text = "3"
+            form.txbAgency.Text = "4"
+            For Each job As Object() In {New Object() {"cartfreq", form.btnWrCart, form.txbCartBox}, New Object() {"ctpower", form.btnWrCart, form.txbCartBox},
+                                         New Object() {"cartauth", form.Button8, form.txbAuthBox}, New Object() {"mainauth", form.Button7, form.txbAuthBoxDev},
+                                         New Object() {"frontsen", form.Button6, form.txbSensorBox}, New Object() {"ctabroad", form.Button2, form.txbLocalBox}}
+                unechoed = job(0)
+                CType(job(1), Button).PerformClick()
+                Assert.Equal("Timeout 1", CType(job(2), TextBox).Text)
+            Next
         End Using
     End Sub
 
