@@ -8,10 +8,9 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handler is wired to FormClosing, so exit_Process runs every time the
-    ''' form starts to close.
+    ''' exit_Process runs every time the form starts to close.
     ''' </summary>
-    Private Sub MainForm_Deactivate(ByVal sender As Object, ByVal e As EventArgs) Handles Me.FormClosing
+    Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As EventArgs) Handles Me.FormClosing
         exit_Process()
     End Sub
 

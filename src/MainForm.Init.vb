@@ -8,13 +8,13 @@ Partial Public Class MainForm
     '보드명 관련 전역변수 정의
     Public BoardModelName As String = "" ' ex) DUSTANDB 
     Public BoardName As String = ""      ' ex) DUSTA
-    Public BoardTypelName As String = "" ' ex) DUSta
+    Public BoardTypeName As String = "" ' ex) DUSta
     Public BoardRunMode As String = ""   ' 실행모드(SERIAL, RF, NB, 5G )
 
     '주어진 펌웨어 바이너리파일(*.BIN)을 읽어서 전체 바이트단위로 내용을 저장하기 위한 변수 (FW DownLoad용)
     Public FWDownBuf(1028) As Byte
     '시리얼통신에서 사용되는 타임아웃(Timeout) 관련 전역변수 정의
-    Public DefalutTimeout As Integer = 1000 '시리얼 통신 DEFAULT TimeOut값 (단위:ms) - 1초
+    Public DefaultTimeout As Integer = 1000 '시리얼 통신 DEFAULT TimeOut값 (단위:ms) - 1초
 
     Public CON_STATUS As String = "" '아두이노 보드 연결 상태값 (COM_OK / COM_NK)
     Public CART_STATUS As String = "" '아두이노 확장 카드 장착 상태값 (CART_OK / CART_NK)

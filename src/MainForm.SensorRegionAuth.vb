@@ -24,12 +24,12 @@ Partial Public Class MainForm
             ' ReceiveData returns.
             retErr = SendData(cmdMessage)
             Dim errCount As Integer = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             ' setTimeout is set before each ReceiveData call. The settings commands use 1500.
             setTimeout = 1500
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             Dim chkStartStr As String = Mid(rxMessage, 1, 1)
             ' If the reply has no "]", InStr returns 0 and Mid throws on a zero start. The Catch
             ' turns that into FAIL, so this check passes whenever a "]" exists.
@@ -46,23 +46,23 @@ Partial Public Class MainForm
                 ' A "fail" payload is handled like a timeout. Any other payload is shown as the
                 ' value.
                 If Reply = "fail" Then
-                    GoTo LABEL01
+                    GoTo cmd_error
                 Else
                     txbFront.Text = Reply
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             tmpCmdMessage = "rearsen"
             cmdMessage = "[sb" + tmpCmdMessage + "]"
             retErr = SendData(cmdMessage)
             errCount = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             setTimeout = 1500
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
 
             chkStartStr = Mid(rxMessage, 1, 1)
             chkEndStr = Mid(rxMessage, InStr(rxMessage, "]"), 1)
@@ -71,12 +71,12 @@ Partial Public Class MainForm
                 Reply = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
 
                 If Reply = "fail" Then
-                    GoTo LABEL01
+                    GoTo cmd_error
                 Else
                     txbRear.Text = Reply
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             txbSensorBox.Text = "SUCCESS"
@@ -84,17 +84,17 @@ Partial Public Class MainForm
 
         Catch ex As Exception
 
-            GoTo LABEL01
+            GoTo cmd_error
 
         End Try
 
-        GoTo LABEL02
+        GoTo cmd_end
 
-LABEL01:
+cmd_error:
         txbSensorBox.Text = "FAIL"
         txbSensorBox.BackColor = Color.Red
 
-LABEL02:
+cmd_end:
         txbSensorBox.Refresh()
 
     End Sub
@@ -121,11 +121,11 @@ LABEL02:
             cmdMessage = "[sb" + tmpCmdMessage + " " + txbFront.Text + "]"
             retErr = SendData(cmdMessage)
             errCount = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             setTimeout = 1500
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             Dim chkStartStr As String = Mid(rxMessage, 1, 1)
             Dim chkEndStr As String = Mid(rxMessage, InStr(rxMessage, "]"), 1)
             Dim Reply As String = Mid(rxMessage, 2, Len(tmpCmdMessage))
@@ -133,21 +133,21 @@ LABEL02:
                 Reply = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
                 If Reply = "success" Then
                 Else
-                    GoTo LABEL01
+                    GoTo cmd_error
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             tmpCmdMessage = "rearsen"
             cmdMessage = "[sb" + tmpCmdMessage + " " + txbRear.Text + "]"
             retErr = SendData(cmdMessage)
             errCount = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             setTimeout = 1500
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
 
             chkStartStr = Mid(rxMessage, 1, 1)
             chkEndStr = Mid(rxMessage, InStr(rxMessage, "]"), 1)
@@ -157,10 +157,10 @@ LABEL02:
 
                 If Reply = "success" Then
                 Else
-                    GoTo LABEL01
+                    GoTo cmd_error
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             txbSensorBox.Text = "SUCCESS"
@@ -168,19 +168,19 @@ LABEL02:
 
         Catch ex As Exception
 
-            GoTo LABEL01
+            GoTo cmd_error
 
         End Try
 
-        GoTo LABEL02
+        GoTo cmd_end
 
-LABEL01:
+cmd_error:
         ' errCount is 0 when SendData failed and 1 when the receive or reply check failed. Str
         ' adds a leading space, so the box shows "Timeout 0" or "Timeout 1".
         txbSensorBox.Text = "Timeout" + Str(errCount)
         txbSensorBox.BackColor = Color.Red
 
-LABEL02:
+cmd_end:
         txbSensorBox.Refresh()
 
     End Sub
@@ -206,34 +206,34 @@ LABEL02:
             cmdMessage = "[sb" + tmpCmdMessage + "]"
             retErr = SendData(cmdMessage)
             Dim errCount As Integer = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             setTimeout = 1500
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             Dim chkStartStr As String = Mid(rxMessage, 1, 1)
             Dim chkEndStr As String = Mid(rxMessage, InStr(rxMessage, "]"), 1)
             Dim Reply As String = Mid(rxMessage, 2, Len(tmpCmdMessage))
             If Reply = tmpCmdMessage And chkStartStr = "[" And chkEndStr = "]" Then
                 Reply = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
                 If Reply = "fail" Then
-                    GoTo LABEL01
+                    GoTo cmd_error
                 Else
                     txbAbroad.Text = Reply
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             tmpCmdMessage = "ctagency"
             cmdMessage = "[sb" + tmpCmdMessage + "]"
             retErr = SendData(cmdMessage)
             errCount = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             setTimeout = 1500
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
 
             chkStartStr = Mid(rxMessage, 1, 1)
             chkEndStr = Mid(rxMessage, InStr(rxMessage, "]"), 1)
@@ -241,12 +241,12 @@ LABEL02:
             If Reply = tmpCmdMessage And chkStartStr = "[" And chkEndStr = "]" Then
                 Reply = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
                 If Reply = "fail" Then
-                    GoTo LABEL01
+                    GoTo cmd_error
                 Else
                     txbAgency.Text = Reply
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             txbAgency.Text = Reply
@@ -256,17 +256,17 @@ LABEL02:
 
         Catch ex As Exception
 
-            GoTo LABEL01
+            GoTo cmd_error
 
         End Try
 
-        GoTo LABEL02
+        GoTo cmd_end
 
-LABEL01:
+cmd_error:
         txbLocalBox.Text = "FAIL"
         txbLocalBox.BackColor = Color.Red
 
-LABEL02:
+cmd_end:
         txbLocalBox.Refresh()
 
     End Sub
@@ -293,11 +293,11 @@ LABEL02:
             cmdMessage = "[sb" + tmpCmdMessage + " " + txbAbroad.Text + "]"
             retErr = SendData(cmdMessage)
             errCount = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             setTimeout = 1500
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             Dim chkStartStr As String = Mid(rxMessage, 1, 1)
             Dim chkEndStr As String = Mid(rxMessage, InStr(rxMessage, "]"), 1)
             Dim Reply As String = Mid(rxMessage, 2, Len(tmpCmdMessage))
@@ -305,21 +305,21 @@ LABEL02:
                 Reply = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
                 If Reply = "success" Then
                 Else
-                    GoTo LABEL01
+                    GoTo cmd_error
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             tmpCmdMessage = "ctagency"
             cmdMessage = "[sb" + tmpCmdMessage + " " + txbAgency.Text + "]"
             retErr = SendData(cmdMessage)
             errCount = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             setTimeout = 1500
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
 
             chkStartStr = Mid(rxMessage, 1, 1)
             chkEndStr = Mid(rxMessage, InStr(rxMessage, "]"), 1)
@@ -329,10 +329,10 @@ LABEL02:
 
                 If Reply = "success" Then
                 Else
-                    GoTo LABEL01
+                    GoTo cmd_error
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             txbLocalBox.Text = "SUCCESS"
@@ -340,19 +340,19 @@ LABEL02:
 
         Catch ex As Exception
 
-            GoTo LABEL01
+            GoTo cmd_error
 
         End Try
 
-        GoTo LABEL02
+        GoTo cmd_end
 
-LABEL01:
+cmd_error:
         ' errCount is 0 when SendData failed and 1 when the receive or reply check failed. Str
         ' adds a leading space, so the box shows "Timeout 0" or "Timeout 1".
         txbLocalBox.Text = "Timeout" + Str(errCount)
         txbLocalBox.BackColor = Color.Red
 
-LABEL02:
+cmd_end:
         txbLocalBox.Refresh()
 
     End Sub
@@ -372,12 +372,12 @@ LABEL02:
             cmdMessage = "[sb" + tmpCmdMessage + "]"
             retErr = SendData(cmdMessage)
             errCount = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             ' The authentication check is given 10000, against 1500 for the settings commands.
             setTimeout = 10000
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             Dim chkStartStr As String = Mid(rxMessage, 1, 1)
             Dim chkEndStr As String = Mid(rxMessage, InStr(rxMessage, "]"), 1)
             Dim Reply As String = Mid(rxMessage, 2, Len(tmpCmdMessage))
@@ -385,10 +385,10 @@ LABEL02:
                 Reply = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
                 If Reply = "success" Then
                 Else
-                    GoTo LABEL01
+                    GoTo cmd_error
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             txbAuthBox.Text = "SUCCESS"
@@ -396,19 +396,19 @@ LABEL02:
 
         Catch ex As Exception
 
-            GoTo LABEL01
+            GoTo cmd_error
 
         End Try
 
-        GoTo LABEL02
+        GoTo cmd_end
 
-LABEL01:
+cmd_error:
         ' errCount is 0 when SendData failed and 1 when the receive or reply check failed. Str
         ' adds a leading space, so the box shows "Timeout 0" or "Timeout 1".
         txbAuthBox.Text = "Timeout" + Str(errCount)
         txbAuthBox.BackColor = Color.Red
 
-LABEL02:
+cmd_end:
         txbAuthBox.Refresh()
 
     End Sub
@@ -600,12 +600,12 @@ LABEL02:
             cmdMessage = "[sb" + tmpCmdMessage + "]"
             retErr = SendData(cmdMessage)
             errCount = 0
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             ' The authentication check is given 10000, against 1500 for the settings commands.
             setTimeout = 10000
             retErr = ReceiveData()
             errCount += 1
-            If retErr = True Then GoTo LABEL01
+            If retErr = True Then GoTo cmd_error
             Dim chkStartStr As String = Mid(rxMessage, 1, 1)
             Dim chkEndStr As String = Mid(rxMessage, InStr(rxMessage, "]"), 1)
             Dim Reply As String = Mid(rxMessage, 2, Len(tmpCmdMessage))
@@ -613,10 +613,10 @@ LABEL02:
                 Reply = Mid(rxMessage, InStr(rxMessage, " ") + 1, InStr(rxMessage, "]") - InStr(rxMessage, " ") - 1)
                 If Reply = "success" Then
                 Else
-                    GoTo LABEL01
+                    GoTo cmd_error
                 End If
             Else
-                GoTo LABEL01
+                GoTo cmd_error
             End If
 
             txbAuthBoxDev.Text = "SUCCESS"
@@ -624,19 +624,19 @@ LABEL02:
 
         Catch ex As Exception
 
-            GoTo LABEL01
+            GoTo cmd_error
 
         End Try
 
-        GoTo LABEL02
+        GoTo cmd_end
 
-LABEL01:
+cmd_error:
         ' errCount is 0 when SendData failed and 1 when the receive or reply check failed. Str
         ' adds a leading space, so the box shows "Timeout 0" or "Timeout 1".
         txbAuthBoxDev.Text = "Timeout" + Str(errCount)
         txbAuthBoxDev.BackColor = Color.Red
 
-LABEL02:
+cmd_end:
         txbAuthBoxDev.Refresh()
 
     End Sub

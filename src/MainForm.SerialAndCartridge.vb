@@ -230,7 +230,7 @@ Partial Public Class MainForm
                 ' belongs to this request.
                 SerialPort1.DiscardInBuffer()
                 SerialPort1.DiscardOutBuffer()
-                SerialPort1.WriteTimeout = -1
+                SerialPort1.WriteTimeout = SerialPort.InfiniteTimeout
                 ' WriteLine appends SerialPort.NewLine, which the device uses as the end of a
                 ' command.
                 SerialPort1.WriteLine(SendMessage)
@@ -256,7 +256,7 @@ Partial Public Class MainForm
                 If setTimeout Then
                     rx_timeout = setTimeout
                 Else
-                    rx_timeout = DefalutTimeout
+                    rx_timeout = DefaultTimeout
                 End If
 
                 rxMessage = ""
