@@ -710,9 +710,8 @@ Partial Public Class AgingForm
                 ' Both buffers are cleared before every write, so any reply not yet read is lost.
                 SerialPort1.DiscardInBuffer()
                 SerialPort1.DiscardOutBuffer()
-                ' A value of -1 is SerialPort.InfiniteTimeout, so the write blocks until it
-                ' finishes.
-                SerialPort1.WriteTimeout = -1
+                ' The write blocks until it finishes.
+                SerialPort1.WriteTimeout = SerialPort.InfiniteTimeout
                 SerialPort1.WriteLine(SendMessage)
             Else
                 MsgBox("통신 포트가 열리지 않았습니다.")
