@@ -408,12 +408,10 @@ AllRight:
                     GoTo FailProcess
                 End If
                 Dim i As Integer
-                Dim tmpstr As Integer
-                tmpstr = Len(nudSN.Text)
                 setModel = nudSN.Text
                 ' Prepends one "0" per pass to reach six digits. For example, "123" runs with i =
                 ' 3, 4 and 5 and gives "000123". A serial of six or more digits is left as it is.
-                For i = tmpstr To 5
+                For i = Len(nudSN.Text) To 5
                     setModel = "0" & setModel
                 Next i
 

@@ -8,7 +8,7 @@ Partial Public Class MainForm
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
 
         Dim i As Integer
-        Dim rCmdMessage, rxFactory, rxTmpStr As String
+        Dim rxModel, rxSN, rxTmpStr As String
 
         ' Fields are cleared first so a failed read leaves them blank instead of showing the
         ' previous device's values.
@@ -63,18 +63,17 @@ Partial Public Class MainForm
                             'Factory
                             txbFactoryDev.Text = Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)
                             'SN data
-                            rxFactory = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
                             ' rxTmpStr now starts at the SN field, so the offsets below index into
                             ' that field alone.
-                            rxTmpStr = rxFactory
-                            rxFactory = Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)
+                            rxTmpStr = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
+                            rxSN = Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)
                             ' A 10-character field is YYMMSSSSSS and a 9-character one is
                             ' YMMSSSSSS. "2403000123" gives 24, 03, 000123.
-                            If Len(rxFactory) = 10 Then
+                            If Len(rxSN) = 10 Then
                                 nudYearDev.Text = Mid(rxTmpStr, 1, 2)
                                 nudMonthDev.Text = Mid(rxTmpStr, 3, 2)
                                 nudSNDev.Text = Mid(rxTmpStr, 5, 6)
-                            ElseIf Len(rxFactory) = 9 Then
+                            ElseIf Len(rxSN) = 9 Then
                                 'Year
                                 nudYearDev.Text = Mid(rxTmpStr, 1, 1)
                                 'month
@@ -86,23 +85,21 @@ Partial Public Class MainForm
                                 Throw New Exception("Wrong message - SN sum")
                             End If
                             'model
-                            rxFactory = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
-                            rxTmpStr = rxFactory
-                            rCmdMessage = Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)
+                            rxTmpStr = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
+                            rxModel = Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)
                             ' "10" selects rdbDevProDev and "20" selects rdbDevLuxDev. Any other
                             ' code clears both, which Button10_Click then refuses to send.
-                            If rCmdMessage = "10" Then
+                            If rxModel = "10" Then
                                 rdbDevProDev.Checked = True
                                 rdbDevLuxDev.Checked = False
-                            ElseIf rCmdMessage = "20" Then
+                            ElseIf rxModel = "20" Then
                                 rdbDevProDev.Checked = False
                                 rdbDevLuxDev.Checked = True
                             Else
                                 rdbDevProDev.Checked = False
                                 rdbDevLuxDev.Checked = False
                             End If
-                            rxFactory = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
-                            rxTmpStr = rxFactory
+                            rxTmpStr = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
                             txbAbroadDev.Text = Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)
                             ' Agency takes everything after the next comma, so any further commas
                             ' stay in it.
@@ -141,8 +138,8 @@ Partial Public Class MainForm
             Dim rxFirstStr As String
             Dim rxLastStr As String
             Dim rxTmpStr As String
-            Dim rxFactory As String
-            Dim rSendYear As String
+            Dim rSerial As String
+            Dim rSendSN As String
             Dim rModel As String
             txbInfoBoxDev.Visible = True
             txbInfoBoxDev.Text = "RUNNING"
@@ -150,11 +147,11 @@ Partial Public Class MainForm
             txbInfoBoxDev.Refresh()
 
             Try
-                rxFactory = nudSNDev.Text
+                rSerial = nudSNDev.Text
                 ' Left-pads the SN with zeros to six digits: "123" becomes "000123". Text of six
                 ' or more digits is sent unchanged.
                 For j As Integer = Len(nudSNDev.Text) To 5
-                    rxFactory = "0" + rxFactory
+                    rSerial = "0" + rSerial
                 Next
                 If rdbDevProDev.Checked = True And rdbDevLuxDev.Checked = False Then
                     rModel = "10"
@@ -167,15 +164,15 @@ Partial Public Class MainForm
                 ' gives the 9-character form the read path also accepts. Year 24, month 3, SN 123
                 ' gives "2403000123".
                 If Len(nudMonthDev.Text) = 2 Then
-                    rSendYear = nudYearDev.Text + nudMonthDev.Text + rxFactory
+                    rSendSN = nudYearDev.Text + nudMonthDev.Text + rSerial
                 ElseIf Len(nudMonthDev.Text) = 1 Then
-                    rSendYear = nudYearDev.Text + "0" + nudMonthDev.Text + rxFactory
+                    rSendSN = nudYearDev.Text + "0" + nudMonthDev.Text + rSerial
                 Else
                     Throw New Exception("Wrong message - SN sum")
                 End If
                 tmpCmdMessage = "wrstconf"
                 ' Example frame: "[sbwrstconf jomt,2403000123,10,X,Y]".
-                cmdMessage = "[sb" + tmpCmdMessage + " " + txbFactoryDev.Text + "," + rSendYear + "," + rModel + "," + txbAbroadDev.Text + "," + txbAgencyDev.Text + "]"
+                cmdMessage = "[sb" + tmpCmdMessage + " " + txbFactoryDev.Text + "," + rSendSN + "," + rModel + "," + txbAbroadDev.Text + "," + txbAgencyDev.Text + "]"
                 retErr = SendData(cmdMessage)
                 i = 0
                 If retErr Then
@@ -276,7 +273,6 @@ Partial Public Class MainForm
         Dim rxFirstStr As String
         Dim rxLastStr As String
         Dim rxTmpStr As String
-        Dim rxFactory As String
 
 
         txbDevInfoBox.Visible = True
@@ -322,22 +318,18 @@ Partial Public Class MainForm
                             'Runtime
                             Dim rtRuntime As ULong
                             ' Val yields 0 for a non-numeric field rather than failing. Dividing
-                            ' by 1000 turns ms into seconds, and CULng rounds the quotient.
-                            rtRuntime = CULng(Val(Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)))
-                            rtRuntime = CULng(rtRuntime / 1000)
+                            ' by 1000 turns ms into seconds, rounded when stored in the ULong.
+                            rtRuntime = Val(Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1))
+                            rtRuntime = rtRuntime / 1000
                             'Runtime Day?
-                            Dim rtRuntimeDay As System.UInt64
                             ' 90061000 ms gives 90061 s, shown as "1Day 01:01:01".
-                            rtRuntimeDay = CULng((rtRuntime) \ 86400)
-                            Dim rtDay = CType(rtRuntimeDay, String)
+                            Dim rtDay As String = rtRuntime \ 86400
                             'Runtime Hour?
-                            rtRuntimeDay = Convert.ToUInt64((rtRuntime Mod 86400) \ 3600)
-                            Dim rtTime = CType(rtRuntimeDay, String)
+                            Dim rtTime As String = (rtRuntime Mod 86400) \ 3600
                             'Runtime Min?
-                            rtRuntimeDay = Convert.ToUInt64((rtRuntime Mod 3600) \ 60)
-                            Dim rtMin = CType(rtRuntimeDay, String)
+                            Dim rtMin As String = (rtRuntime Mod 3600) \ 60
                             'Runtime Sec?
-                            Dim rtSec = CType(rtRuntime Mod 60, String)
+                            Dim rtSec As String = rtRuntime Mod 60
                             txbRuntime.Text = rtDay + "Day "
                             ' rtTime is a String here, converted to a number for the comparison.
                             ' Values below 10 get a leading zero.
@@ -357,24 +349,20 @@ Partial Public Class MainForm
                                 txbRuntime.Text = txbRuntime.Text + rtSec
                             End If
 
-                            rxFactory = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
-                            rxTmpStr = rxFactory
+                            rxTmpStr = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
 
                             'Ready Time
                             rtRuntime = Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)
-                            rtRuntime = CULng(rtRuntime / 1000)
+                            rtRuntime = rtRuntime / 1000
 
                             'Runtime Day?
-                            rtRuntimeDay = CULng((rtRuntime) \ 86400)
-                            rtDay = CType(rtRuntimeDay, String)
+                            rtDay = rtRuntime \ 86400
                             'Runtime Hour?
-                            rtRuntimeDay = Convert.ToUInt64((rtRuntime Mod 86400) \ 3600)
-                            rtTime = CType(rtRuntimeDay, String)
+                            rtTime = (rtRuntime Mod 86400) \ 3600
                             'Runtime Min?
-                            rtRuntimeDay = Convert.ToUInt64((rtRuntime Mod 3600) \ 60)
-                            rtMin = CType(rtRuntimeDay, String)
+                            rtMin = (rtRuntime Mod 3600) \ 60
                             'Runtime Sec?
-                            rtSec = CType(rtRuntime Mod 60, String)
+                            rtSec = rtRuntime Mod 60
                             txbReadyTime.Text = rtDay + "Day "
 
                             If rtTime < 10 Then
@@ -393,14 +381,12 @@ Partial Public Class MainForm
                                 txbReadyTime.Text = txbReadyTime.Text + rtSec
                             End If
 
-                            rxFactory = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
-                            rxTmpStr = rxFactory
+                            rxTmpStr = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
 
                             'Remember cnt
                             txbRFCnt.Text = Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)
 
-                            rxFactory = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
-                            rxTmpStr = rxFactory
+                            rxTmpStr = Mid(rxTmpStr, InStr(rxTmpStr, ",") + 1, Len(rxTmpStr))
 
                             'Error countT
                             txbErrCnt.Text = Mid(rxTmpStr, 1, InStr(rxTmpStr, ",") - 1)
