@@ -23,7 +23,7 @@ Partial Public Class AgingForm
         cboComPort.Text = "PRESS!"
 
         ' The per-channel record fields are cleared from index 0 through CNT_CH.
-        JsonFull_Reset()
+        RecordFull_Reset()
         error_check(1) = 0
         error_check(2) = 0
         error_check(3) = 0
@@ -204,7 +204,7 @@ Partial Public Class AgingForm
         Read_ini()
 
     End Sub
-    Private Sub JsonFull_Reset()
+    Private Sub RecordFull_Reset()
 
         Dim nCnt As Int32
 
@@ -254,7 +254,7 @@ Partial Public Class AgingForm
         Next
 
     End Sub
-    Private Sub JsonData_reset(ByVal i As Int16)
+    Private Sub RecordData_reset(ByVal i As Int16)
 
         AG_Cart_SN(i) = Nothing
         AG_DATE(i) = Nothing
@@ -286,7 +286,7 @@ Partial Public Class AgingForm
             before_cart(chNum) = 0
             before_shot(chNum) = 0
 
-            JsonData_reset(chNum)
+            RecordData_reset(chNum)
 
             txbInfoBox(chNum).Text = "RUNNING"
             txbInfoBox(chNum).BackColor = Color.Blue
